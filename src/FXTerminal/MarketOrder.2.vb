@@ -1,0 +1,43 @@
+#Region "Imports"
+
+Imports DevExpress.XtraEditors
+Imports DevExpress.XtraEditors.Repository
+
+#End Region
+Namespace FXTerminal
+Partial Public Class MarketOrder
+    Inherits DevExpress.XtraEditors.XtraForm
+
+
+#Region "Change Currency"
+
+    Private Sub UpdateView()
+
+        ' An inactive instrument closes the window and returns, so no controls are refreshed after
+        ' closing.
+        If Not myTempTrade.Active Then
+            Me.Close()
+            Exit Sub
+        End If
+
+        ' Sell uses the bid, buy the ask; amount 1000 at bid 1.2345 shows 1234.50.
+        BtnSell.Text = Language.CurrentLanguage.Item(9676) & ((TxtAmount.Value * myTempTrade.Bid)).ToString("F2")
+        BtnBuy.Text = Language.CurrentLanguage.Item(9692) & ((TxtAmount.Value * myTempTrade.Ask)).ToString("F2")
+
+        lblsell.Text = myTempTrade.Bid.ToString("F4")
+        lblbuy.Text = myTempTrade.Ask.ToString("F4")
+
+        lblbuy.ForeColor = Color.Chartreuse
+        lblsell.ForeColor = Color.FromArgb(229, 130, 142)
+
+        BtnBuy.Enabled = IsBuy
+        BtnSell.Enabled = IsSell
+
+        LblInformations.Text = Title
+
+    End Sub
+
+#End Region
+
+End Class
+End Namespace
