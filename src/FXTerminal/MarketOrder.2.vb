@@ -8,6 +8,25 @@ Namespace FXTerminal
 Partial Public Class MarketOrder
     Inherits DevExpress.XtraEditors.XtraForm
 
+    ' The instrument this window trades; IsBuy, IsSell and Title are set by whoever opens it.
+    Private ReadOnly myTempTrade As Trade
+    Public IsBuy As Boolean
+    Public IsSell As Boolean
+    Public Title As String
+
+    Public Sub New(ByVal trade As Trade)
+        ' Set first: InitializeComponent sets the amount, which refreshes the view.
+        myTempTrade = trade
+        InitializeComponent()
+    End Sub
+
+    Private Sub MarketOrder_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
+        UpdateView()
+    End Sub
+
+    Private Sub TxtAmount_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TxtAmount.EditValueChanged
+        If IsHandleCreated Then UpdateView()
+    End Sub
 
 #Region "Change Currency"
 

@@ -20,7 +20,14 @@ Partial Class MarketOrder
     Friend WithEvents LabelControl2 As DevExpress.XtraEditors.LabelControl
     Friend WithEvents Txtvade As DevExpress.XtraEditors.LabelControl
     Friend WithEvents LabelControl8 As DevExpress.XtraEditors.LabelControl
-    Friend WithEvents Alerter As DevExpress.XtraBars.Alerter.AlertControl
+    Friend WithEvents NtAlert As DevExpress.XtraBars.Alerter.AlertControl
     Friend WithEvents LabelControl5 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl1 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents PanelControl1 As DevExpress.XtraEditors.PanelControl
+    Friend WithEvents LabelControl6 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl9 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents LabelControl10 As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblbuy As DevExpress.XtraEditors.LabelControl
+    Friend WithEvents lblsell As DevExpress.XtraEditors.LabelControl
 End Class
 End Namespace
