@@ -15,7 +15,6 @@ Partial Public Class MarketOrder
     Public Title As String
 
     Public Sub New(ByVal trade As Trade)
-        ' Set first: InitializeComponent sets the amount, which refreshes the view.
         myTempTrade = trade
         InitializeComponent()
     End Sub
@@ -24,6 +23,7 @@ Partial Public Class MarketOrder
         UpdateView()
     End Sub
 
+    ' InitializeComponent sets the amount too; the view is first drawn when the window loads.
     Private Sub TxtAmount_EditValueChanged(ByVal sender As Object, ByVal e As EventArgs) Handles TxtAmount.EditValueChanged
         If IsHandleCreated Then UpdateView()
     End Sub
