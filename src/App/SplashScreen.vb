@@ -11,13 +11,12 @@ Public Class SplashScreen
     Private Sub SplashScreen_Load(ByVal sender As Object, ByVal e As EventArgs) Handles Me.Load
         Dim args = My.Application.CommandLineArgs
         Dim quote As New Trade()
-        Dim order As MarketOrder
         If args.Count >= 3 Then
             quote.Bid = ParseInvariantDouble(args(1))
             quote.Ask = ParseInvariantDouble(args(2))
         End If
         quote.Active = quote.Bid > 0 AndAlso quote.Ask > 0
-        order = New MarketOrder(quote)
+        Dim order As New MarketOrder(quote)
         order.IsBuy = True
         order.IsSell = True
         order.Title = If(args.Count > 0, args(0), String.Empty)
