@@ -29,6 +29,7 @@ Public Class StartTests
         Dim resolve = Function(name As String) CType(resolver.Invoke(application, {Nothing, New ResolveEventArgs(name)}), Assembly)
         Assert.Equal("Newtonsoft.Json", resolve("Newtonsoft.Json, Version=13.0.0.0, Culture=neutral").GetName().Name)
         Assert.NotNull(resolve("DevExpress.XtraEditors.v14.1").GetType("DevExpress.XtraEditors.XtraForm"))
+        Assert.Same(resolve("DevExpress.XtraEditors.v14.1"), resolve("DevExpress.XtraEditors.v14.1, Version=14.1.0.0"))
         Assert.Null(resolve("Some.Other.Library"))
     End Sub
 End Class

@@ -38,6 +38,14 @@ Namespace My
 
             Dim requestedAssembly As AssemblyName = New AssemblyName(args.Name)
 
+            ' A library this handler loaded from bytes before is handed back, so that its types
+            ' exist only once however often the name is asked for.
+            For Each loaded As Assembly In AppDomain.CurrentDomain.GetAssemblies()
+                If Not loaded.IsDynamic AndAlso loaded.Location = "" AndAlso loaded.GetName().Name = requestedAssembly.Name Then
+                    Return loaded
+                End If
+            Next
+
             If requestedAssembly.Name = "DevExpress.Data.v14.1" Then
                 Return Assembly.Load(ImageResources.DevExpress_Data_v14_1)
             End If
