@@ -24,7 +24,7 @@ Public Class StartTests
 
     <Fact>
     Public Sub ResolverLoadsEmbeddedLibrariesByName()
-        Dim resolver = GetType(My.MyApplication).GetMethod("DomainManagerUILoader", BindingFlags.NonPublic Or BindingFlags.Instance)
+        Dim resolver = GetType(My.MyApplication).GetMethod("LoadEmbeddedAssembly", BindingFlags.NonPublic Or BindingFlags.Instance)
         Dim application = StartedApplication()
         Dim resolve = Function(name As String) CType(resolver.Invoke(application, {Nothing, New ResolveEventArgs(name)}), Assembly)
         Assert.Equal("Newtonsoft.Json", resolve("Newtonsoft.Json, Version=13.0.0.0, Culture=neutral").GetName().Name)

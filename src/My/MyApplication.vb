@@ -11,7 +11,7 @@ Namespace My
             ' Registered before anything else runs, so the embedded libraries are found on first
             ' use. AssemblyResolve fires only when normal probing fails, so copies sitting beside
             ' the executable take precedence.
-            AddHandler AppDomain.CurrentDomain.AssemblyResolve, AddressOf DomainManagerUILoader
+            AddHandler AppDomain.CurrentDomain.AssemblyResolve, AddressOf LoadEmbeddedAssembly
 
             ' Pinned so parsing and display do not follow Windows regional settings. For example,
             ' 1234.5 with format N2 always shows as "1,234.50".
@@ -34,7 +34,7 @@ Namespace My
         ''' Matches on simple name only; the requested version, culture and public key are ignored.
         ''' Returning Nothing for any other name lets that load fail as usual.
         ''' </summary>
-        Private Function DomainManagerUILoader(ByVal sender As Object, ByVal args As ResolveEventArgs) As Assembly
+        Private Function LoadEmbeddedAssembly(ByVal sender As Object, ByVal args As ResolveEventArgs) As Assembly
 
             Dim requestedAssembly As AssemblyName = New AssemblyName(args.Name)
 
