@@ -9,13 +9,13 @@ Partial Public Class MarketOrder
     Inherits DevExpress.XtraEditors.XtraForm
 
     ' The instrument this window trades; IsBuy, IsSell and Title are set by whoever opens it.
-    Private ReadOnly myTempTrade As Trade
+    Private ReadOnly myTrade As Trade
     Public IsBuy As Boolean
     Public IsSell As Boolean
     Public Title As String
 
     Public Sub New(ByVal trade As Trade)
-        myTempTrade = trade
+        myTrade = trade
         InitializeComponent()
     End Sub
 
@@ -34,17 +34,17 @@ Partial Public Class MarketOrder
 
         ' An inactive instrument closes the window and returns, so no controls are refreshed after
         ' closing.
-        If Not myTempTrade.Active Then
+        If Not myTrade.Active Then
             Me.Close()
             Exit Sub
         End If
 
         ' Sell uses the bid, buy the ask; amount 1000 at bid 1.2345 shows 1234.50.
-        BtnSell.Text = Language.CurrentLanguage.Item(9676) & ((TxtAmount.Value * myTempTrade.Bid)).ToString("F2")
-        BtnBuy.Text = Language.CurrentLanguage.Item(9692) & ((TxtAmount.Value * myTempTrade.Ask)).ToString("F2")
+        BtnSell.Text = Language.CurrentLanguage.Item(9676) & (TxtAmount.Value * myTrade.Bid).ToString("F2")
+        BtnBuy.Text = Language.CurrentLanguage.Item(9692) & (TxtAmount.Value * myTrade.Ask).ToString("F2")
 
-        lblsell.Text = myTempTrade.Bid.ToString("F4")
-        lblbuy.Text = myTempTrade.Ask.ToString("F4")
+        lblsell.Text = myTrade.Bid.ToString("F4")
+        lblbuy.Text = myTrade.Ask.ToString("F4")
 
         lblbuy.ForeColor = Color.Chartreuse
         lblsell.ForeColor = Color.FromArgb(229, 130, 142)
