@@ -87,8 +87,7 @@ Namespace My
                 Return Assembly.Load(ImageResources.Newtonsoft_Json)
             End If
             If requestedAssembly.Name = "NDde" Then
-                ' The assembly name and the resource name differ here.
-                Return Assembly.Load(ImageResources.DdeBinary)
+                Return Assembly.Load(ImageResources.NDde)
             End If
             Return Nothing
         End Function

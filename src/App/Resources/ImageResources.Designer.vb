@@ -156,7 +156,7 @@ Namespace App.Resources
             End Get
         End Property
 
-        Friend ReadOnly Property DdeBinary() As Byte()
+        Friend ReadOnly Property NDde() As Byte()
             Get
                 Dim obj As Object = ResourceManager.GetObject("NDde", resourceCulture)
                 Return CType(obj, Byte())
@@ -206,7 +206,7 @@ Namespace App.Resources
 
         Friend ReadOnly Property Symbols() As String
             Get
-                Return CType(ResourceManager.GetObject("Symbols", resourceCulture), String)
+                Return ResourceManager.GetString("Symbols", resourceCulture)
             End Get
         End Property
     End Module
