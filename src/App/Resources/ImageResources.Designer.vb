@@ -23,7 +23,7 @@ Namespace App.Resources
         Friend ReadOnly Property ResourceManager() As Global.System.Resources.ResourceManager
             Get
                 If Object.ReferenceEquals(resourceMan, Nothing) Then
-                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("My.Resources.Ao6QQexvBrpDggYCXu", GetType(ImageResources).Assembly)
+                    Dim temp As Global.System.Resources.ResourceManager = New Global.System.Resources.ResourceManager("App.Resources.ImageResources", GetType(ImageResources).Assembly)
                     resourceMan = temp
                 End If
                 Return resourceMan
