@@ -33,12 +33,12 @@ Public Class SafeConvertTests
     End Sub
 
     <Fact>
-    Public Sub AdvanceUntilMatchSaysTrueEveryBthCall()
-        Dim a As Integer = 0
-        Assert.False(AdvanceUntilMatch(a, 3))
-        Assert.False(AdvanceUntilMatch(a, 3))
-        Assert.True(AdvanceUntilMatch(a, 3))
-        Assert.Equal(0, a)
+    Public Sub AdvanceUntilMatchSaysTrueWhenTheCounterReachesTheCount()
+        Dim counter As Integer = 0
+        Assert.False(AdvanceUntilMatch(counter, 3))
+        Assert.False(AdvanceUntilMatch(counter, 3))
+        Assert.True(AdvanceUntilMatch(counter, 3))
+        Assert.Equal(0, counter)
     End Sub
 
     <Fact>
